@@ -2,11 +2,11 @@ Public Class ConfirmExitForm
     Private Sub Button_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Exit.Click
 
         ' Val gives 0 for empty or non-numeric text, so such input falls to the five-second
-        ' minimum; "7.6" is stored as 8.
+        ' minimum; "7.6" is stored as 8, and a time longer than the timer can hold as its longest.
         If Val(TextBox_SlideTime.Text) < 5 Then
             My.Settings.SlideTimer = 5
         Else
-            My.Settings.SlideTimer = CInt(Val(TextBox_SlideTime.Text))
+            My.Settings.SlideTimer = CInt(Math.Min(Val(TextBox_SlideTime.Text), Integer.MaxValue \ 1000))
         End If
 
         My.Settings.WhiteBackground = CheckBox_WhiteBars.Checked

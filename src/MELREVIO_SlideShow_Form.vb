@@ -14,7 +14,7 @@ Public Class MELREVIO_SlideShow_Form
         Pictures = IO.Directory.GetFiles(My.Application.Info.DirectoryPath, "*.jpg")
         Array.Sort(Pictures)
         If Pictures.Length > 0 Then ShowPicture(0)
-        Slide_Timer.Interval = My.Settings.SlideTimer * 1000
+        Slide_Timer.Interval = Math.Min(My.Settings.SlideTimer, Integer.MaxValue \ 1000) * 1000
         Slide_Timer.Enabled = Pictures.Length > 0
         Cursor.Hide()
     End Sub

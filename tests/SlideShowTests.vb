@@ -62,6 +62,8 @@ Public Class SlideShowTests
         Assert.True(Panel.CheckBox_WhiteBars.Checked And Panel.CheckBox_Random.Checked And Panel.CheckBox_FileName.Checked)
         QuitWith("")
         Assert.Equal(5, Settings.SlideTimer)
+        QuitWith("99999999999")
+        Assert.Equal(2147483, Settings.SlideTimer)
     End Sub
 
     <Fact>
@@ -127,7 +129,9 @@ Public Class SlideShowTests
 
     <Fact>
     Public Sub EmptyFolderShowsOnlyTheBackground()
+        Settings.SlideTimer = 3000000
         Dim Show = StartShow()
+        Assert.Equal(2147483000, Show.Slide_Timer.Interval)
         Assert.Null(Show.PictureBox_Slide.Image)
         Assert.False(Show.Slide_Timer.Enabled)
     End Sub
