@@ -23,7 +23,7 @@ Public Class ConfirmExitForm
     End Sub
 
     Private Sub ConfirmExitForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If Val(My.Settings.SlideTimer) < 5 Then
+        If My.Settings.SlideTimer < 5 Then
             My.Settings.SlideTimer = 5
         End If
         My.Settings.Save()
@@ -33,11 +33,11 @@ Public Class ConfirmExitForm
         CheckBox_Random.Checked = My.Settings.Random
         CheckBox_FileName.Checked = My.Settings.FileName
 
-        FolderName_TextBox.Text = My.Application.Info.DirectoryPath.ToString
+        FolderName_TextBox.Text = My.Application.Info.DirectoryPath
         Dim AppVersion As String = "1.00"
         Try
             ' If this throws, the panel shows v1.00.
-            AppVersion = System.Windows.Forms.Application.ProductVersion.ToString
+            AppVersion = System.Windows.Forms.Application.ProductVersion
         Catch ex As Exception
 
         End Try
